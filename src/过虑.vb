@@ -108,7 +108,7 @@ Public Class 过虑
         Try
             ' Loading a row's id here switches Button1 into update mode for that rule.
             _type = DGV现在网站.CurrentRow.Cells("id").Value
-            TB网站名称.Text = DGV现在网站.CurrentRow.Cells("name").Value
+            TB网站名称.Text = DGV现在网站.CurrentRow.Cells(过虑名称.Name).Value
             Button1.Text = "修改"
         Catch ex As Exception
         End Try
@@ -117,7 +117,7 @@ Public Class 过虑
     Private Sub 现在已经添加的过虑_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV现在网站.CellClick
         Try
             _type = DGV现在网站.CurrentRow.Cells("id").Value
-            TB网站名称.Text = DGV现在网站.CurrentRow.Cells("name").Value
+            TB网站名称.Text = DGV现在网站.CurrentRow.Cells(过虑名称.Name).Value
             Button1.Text = "修改"
         Catch ex As Exception
         End Try

@@ -72,14 +72,26 @@ Public Class 对话框测试
     End Sub
 
     <Fact>
-    Public Sub 过虑_添加规则()
+    Public Sub 过虑_添加并修改规则()
         清空("过滤规则")
         Using f As New 过虑()
             f.Show()
-            f.TB网站名称.Text = "弹窗"
-            f.Button1.PerformClick()
-            Assert.Equal("弹窗", dbhelper.读取数据库("select name from 过滤规则").Rows(0)("name"))
+            For Each 规则 As String In {"广告", "弹窗"}
+                f.TB网站名称.Text = 规则
+                f.Button1.PerformClick()
+            Next
             Assert.Equal("弹窗", f.DGV现在网站.Rows(0).Cells(0).Value)
+            f.DGV现在网站.CurrentCell = f.DGV现在网站.Rows(1).Cells(0)
+            f.修改ToolStripMenuItem.PerformClick()
+            Assert.Equal("广告", f.TB网站名称.Text)
+            Assert.Equal("修改", f.Button1.Text)
+            f.TB网站名称.Text = "横幅"
+            f.Button1.PerformClick()
+            Dim dt As DataTable = dbhelper.读取数据库("select name from 过滤规则 order by id")
+            Assert.Equal(2, dt.Rows.Count)
+            Assert.Equal("横幅", dt.Rows(0)("name"))
+            Assert.Equal("弹窗", dt.Rows(1)("name"))
+            Assert.Equal("横幅", f.DGV现在网站.Rows(1).Cells(0).Value)
         End Using
     End Sub
 
