@@ -35,14 +35,11 @@ Public Class 添加网站
         TB网站地址.Text = "http://"
         Me.Button1.Text = "添加"
         修改标识 = 0
-        ' DataSource is assigned only when the table has at least one row.
         Dim get_error As DataTable = dbhelper.读取数据库("select * from webwy_web")
-        If get_error.Rows.Count > 0 Then
-            网站名称.DataPropertyName = "name"
-            网站地址.DataPropertyName = "url"
-            id.DataPropertyName = "id"
-            DGV现在网站.DataSource = get_error
-        End If
+        网站名称.DataPropertyName = "name"
+        网站地址.DataPropertyName = "url"
+        id.DataPropertyName = "id"
+        DGV现在网站.DataSource = get_error
     End Sub
 
     Public Sub 读取过虑数据(ByVal cid As Integer)

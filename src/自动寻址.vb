@@ -10,12 +10,9 @@ Public Class 自动寻址
         Button1.Text = "添加"
         AI11 = 0
         Dim dt As DataTable = dbhelper.读取数据库("select id,name from tb_hyw")
-        ' When the table has no rows, the grid's data source is left as it was.
-        If dt.Rows.Count > 0 Then
-            包含名称.DataPropertyName = "name"
-            id.DataPropertyName = "id"
-            DGV现在网站.DataSource = dt
-        End If
+        包含名称.DataPropertyName = "name"
+        id.DataPropertyName = "id"
+        DGV现在网站.DataSource = dt
     End Sub
 
     Sub 添加数据()

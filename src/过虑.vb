@@ -14,11 +14,9 @@ Public Class 过虑
         Button1.Text = "添加"
         _type = 0
         Dim dt As DataTable = dbhelper.读取数据库("select * from 过滤规则 order by id desc")
-        If dt.Rows.Count > 0 Then
-            过虑名称.DataPropertyName = "name"
-            id.DataPropertyName = "id"
-            DGV现在网站.DataSource = dt
-        End If
+        过虑名称.DataPropertyName = "name"
+        id.DataPropertyName = "id"
+        DGV现在网站.DataSource = dt
     End Sub
 
 

@@ -115,6 +115,27 @@ Public Class 对话框测试
     End Sub
 
     <Fact>
+    Public Sub 删除最后一行后列表清空()
+        清空("webwy_web", "过滤规则", "tb_hyw")
+        dbhelper.执行数据库("insert into webwy_web(name,url) values('甲','http://a.example')")
+        dbhelper.执行数据库("insert into 过滤规则(name) values('广告')")
+        dbhelper.执行数据库("insert into tb_hyw(name) values('http://a.example')")
+        Using f1 As New 添加网站(), f2 As New 过虑(), f3 As New 自动寻址()
+            f1.Show()
+            f2.Show()
+            f3.Show()
+            Assert.Equal(3, f1.DGV现在网站.Rows.Count + f2.DGV现在网站.Rows.Count + f3.DGV现在网站.Rows.Count)
+            清空("webwy_web", "过滤规则", "tb_hyw")
+            f1.读取数据()
+            f2.读取数据()
+            f3.读取数据()
+            Assert.Equal(0, f1.DGV现在网站.Rows.Count)
+            Assert.Equal(0, f2.DGV现在网站.Rows.Count)
+            Assert.Equal(0, f3.DGV现在网站.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 执行数据库_失败或未改动时为False()
         Assert.False(dbhelper.执行数据库("insert into 无此表(name) values('x')"))
         清空("tb_hyw")
