@@ -194,8 +194,12 @@ Public Class 添加网站
             TB网站地址.Text = DGV现在网站.CurrentRow.Cells(1).Value
             TB网站名称.Text = DGV现在网站.CurrentRow.Cells(0).Value
             Me.Button1.Text = "修改"
+            选中网站名称 = DGV现在网站.CurrentRow.Cells(0).Value
             过虑选中网站标识 = 修改标识
             读取过虑数据(过虑选中网站标识)
+            读取包含数据(过虑选中网站标识)
+            过虑标识 = 0
+            选中网站标识 = 0
         Catch ex As Exception
         End Try
     End Sub
@@ -215,6 +219,8 @@ Public Class 添加网站
             读取包含数据(过虑选中网站标识)
             TB过虑名称.Text = ""
             TB包含.Text = ""
+            过虑标识 = 0
+            选中网站标识 = 0
         Catch ex As Exception
         End Try
     End Sub
@@ -276,12 +282,15 @@ Public Class 添加网站
     End Sub
 
     Private Sub 删除ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
-            If dbhelper.执行数据库("delete from webwy_srl where id=" & DataGridView1过虑.CurrentRow.Cells(3).Value) = True Then
-                Threading.Thread.Sleep(1000)
-                读取过虑数据(过虑选中网站标识)
+        Try
+            If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
+                If dbhelper.执行数据库("delete from webwy_srl where id=" & DataGridView1过虑.CurrentRow.Cells(3).Value) = True Then
+                    Threading.Thread.Sleep(1000)
+                    读取过虑数据(过虑选中网站标识)
+                End If
             End If
-        End If
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub TB过虑名称_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TB过虑名称.KeyDown
@@ -349,12 +358,15 @@ Public Class 添加网站
     End Sub
 
     Private Sub 删除ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
-        If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
-            If dbhelper.执行数据库("delete from webwy_srlcon where id=" & DataGridView1包含.CurrentRow.Cells(3).Value) = True Then
-                Threading.Thread.Sleep(1000)
-                读取包含数据(过虑选中网站标识)
+        Try
+            If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
+                If dbhelper.执行数据库("delete from webwy_srlcon where id=" & DataGridView1包含.CurrentRow.Cells(3).Value) = True Then
+                    Threading.Thread.Sleep(1000)
+                    读取包含数据(过虑选中网站标识)
+                End If
             End If
-        End If
+        Catch ex As Exception
+        End Try
     End Sub
 
 End Class

@@ -68,6 +68,46 @@ Public Class 对话框测试
             Next
             Assert.Equal("广告", f.DataGridView1过虑.Rows(0).Cells(0).Value)
             Assert.Equal("新闻", f.DataGridView1包含.Rows(0).Cells(0).Value)
+            ' An edit begun under 乙 and left for another website: the next keyword is that website's own.
+            f.DataGridView1过虑.CurrentCell = f.DataGridView1过虑.Rows(0).Cells(0)
+            f.ToolStripMenuItem1.PerformClick()
+            f.DataGridView1包含.CurrentCell = f.DataGridView1包含.Rows(0).Cells(0)
+            f.ToolStripMenuItem4.PerformClick()
+            Assert.Equal("修改修改", f.BT过虑确定.Text & f.BT包含.Text)
+            点击行(f.DGV现在网站, 0)
+            f.TB过虑名称.Text = "弹窗"
+            f.BT过虑确定.PerformClick()
+            f.TB包含.Text = "体育"
+            f.BT包含.PerformClick()
+            Assert.Equal("广告,弹窗", String.Join(",", From r As DataRow In dbhelper.读取数据库("select name from webwy_srl order by id").Rows Select r(0)))
+            Assert.Equal("新闻,体育", String.Join(",", From r As DataRow In dbhelper.读取数据库("select name from webwy_srlcon order by id").Rows Select r(0)))
+        End Using
+    End Sub
+
+    ' Answers the next MsgBox with Yes, as the user would.
+    Private Shared Sub 下个对话框答是()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal Then
+                                       t.Dispose()
+                                       f.DialogResult = DialogResult.Yes
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    <Fact>
+    Public Sub 添加网站_关键词列表为空时删除()
+        清空("webwy_web", "webwy_srl", "webwy_srlcon")
+        Using f As New 添加网站()
+            f.Show()
+            For Each 删除 As ToolStripMenuItem In {f.ToolStripMenuItem3, f.ToolStripMenuItem5}
+                下个对话框答是()
+                删除.PerformClick()
+            Next
         End Using
     End Sub
 
