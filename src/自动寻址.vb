@@ -2,13 +2,13 @@ Public Class 自动寻址
     ''' <summary>
     ''' Holds 0 in add mode; otherwise it is the id of the row being edited, and Button1 reads "修改".
     ''' </summary>
-    Dim AI11 As Integer = 0
+    Dim 修改标识 As Integer = 0
 
     Sub 读取数据()
         ' Returns the form to add mode before reloading the grid.
         TB网站名称.Text = ""
         Button1.Text = "添加"
-        AI11 = 0
+        修改标识 = 0
         Dim dt As DataTable = dbhelper.读取数据库("select id,name from tb_hyw")
         包含名称.DataPropertyName = "name"
         id.DataPropertyName = "id"
@@ -42,10 +42,10 @@ Public Class 自动寻址
             MsgBox("网站名称不能为空。")
             TB网站名称.Focus()
         Else
-            If dbhelper.执行数据库("update tb_hyw set [name]='" & Replace(TB网站名称.Text, "'", "''") & "' where id=" & AI11) Then
+            If dbhelper.执行数据库("update tb_hyw set [name]='" & Replace(TB网站名称.Text, "'", "''") & "' where id=" & 修改标识) Then
                 TB网站名称.Text = ""
                 Button1.Text = "添加"
-                AI11 = 0
+                修改标识 = 0
                 System.Threading.Thread.Sleep(1000)
                 读取数据()
             Else
@@ -66,8 +66,8 @@ Public Class 自动寻址
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            ' The mode chosen by AI11 decides between insert and update.
-            If AI11 = 0 Then
+            ' The mode chosen by 修改标识 decides between insert and update.
+            If 修改标识 = 0 Then
                 添加数据()
             Else
                 修改数据()
@@ -98,7 +98,7 @@ Public Class 自动寻址
 
     Private Sub 修改ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 修改ToolStripMenuItem.Click
         Try
-            AI11 = DGV现在网站.CurrentRow.Cells("id").Value
+            修改标识 = DGV现在网站.CurrentRow.Cells("id").Value
             TB网站名称.Text = DGV现在网站.CurrentRow.Cells(包含名称.Name).Value
             Button1.Text = "修改"
         Catch ex As Exception
@@ -109,7 +109,7 @@ Public Class 自动寻址
     Private Sub DGV现在网站_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV现在网站.CellClick
         Try
             ' Clicking any cell puts the form into edit mode for the current row.
-            AI11 = DGV现在网站.CurrentRow.Cells("id").Value
+            修改标识 = DGV现在网站.CurrentRow.Cells("id").Value
             TB网站名称.Text = DGV现在网站.CurrentRow.Cells(包含名称.Name).Value
             Button1.Text = "修改"
         Catch ex As Exception

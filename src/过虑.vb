@@ -4,7 +4,7 @@ Public Class 过虑
     ''' Holds the id of the rule being renamed, where 0 means add mode; Button1_Click branches on
     ''' it.
     ''' </summary>
-    Private _type As Integer = 0
+    Private 修改标识 As Integer = 0
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -12,7 +12,7 @@ Public Class 过虑
         ' Clears the text box and returns to add mode before reloading.
         TB网站名称.Text = ""
         Button1.Text = "添加"
-        _type = 0
+        修改标识 = 0
         Dim dt As DataTable = dbhelper.读取数据库("select * from 过滤规则 order by id desc")
         过虑名称.DataPropertyName = "name"
         id.DataPropertyName = "id"
@@ -50,10 +50,10 @@ Public Class 过虑
             Exit Sub
         End If
         ' Reset to add mode only after the update succeeds; on failure the edited id is kept.
-        If dbhelper.执行数据库("update 过滤规则 set name='" + Replace(TB网站名称.Text, "'", "''") + "' where id=" & _type) Then
+        If dbhelper.执行数据库("update 过滤规则 set name='" + Replace(TB网站名称.Text, "'", "''") + "' where id=" & 修改标识) Then
             TB网站名称.Text = ""
             Button1.Text = "添加"
-            _type = 0
+            修改标识 = 0
             Threading.Thread.Sleep(1000)
             Me.读取数据()
         Else
@@ -72,7 +72,7 @@ Public Class 过虑
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            If _type = 0 Then
+            If 修改标识 = 0 Then
                 Me.添加数据()
             Else
                 Me.修改数据()
@@ -105,7 +105,7 @@ Public Class 过虑
     Private Sub 修改ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 修改ToolStripMenuItem.Click
         Try
             ' Loading a row's id here switches Button1 into update mode for that rule.
-            _type = DGV现在网站.CurrentRow.Cells("id").Value
+            修改标识 = DGV现在网站.CurrentRow.Cells("id").Value
             TB网站名称.Text = DGV现在网站.CurrentRow.Cells(过虑名称.Name).Value
             Button1.Text = "修改"
         Catch ex As Exception
@@ -114,7 +114,7 @@ Public Class 过虑
 
     Private Sub 现在已经添加的过虑_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV现在网站.CellClick
         Try
-            _type = DGV现在网站.CurrentRow.Cells("id").Value
+            修改标识 = DGV现在网站.CurrentRow.Cells("id").Value
             TB网站名称.Text = DGV现在网站.CurrentRow.Cells(过虑名称.Name).Value
             Button1.Text = "修改"
         Catch ex As Exception
