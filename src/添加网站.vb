@@ -18,11 +18,11 @@ Public Class 添加网站
     ''' Id of the selected website, used as cid for both keyword lists. While it is 0, adding a
     ''' keyword is refused.
     ''' </summary>
-    Dim 过虑选中网站标识 As Integer = 0
+    Dim 选中网站标识 As Integer = 0
     ''' <summary>
     ''' Id of the include row being edited, set by ToolStripMenuItem4. 0 means BT包含 inserts.
     ''' </summary>
-    Dim 选中网站标识 As Integer = 0
+    Dim 包含标识 As Integer = 0
     ''' <summary>
     ''' Copied into wname when a keyword row is inserted.
     ''' </summary>
@@ -195,11 +195,11 @@ Public Class 添加网站
             TB网站名称.Text = DGV现在网站.CurrentRow.Cells(0).Value
             Me.Button1.Text = "修改"
             选中网站名称 = DGV现在网站.CurrentRow.Cells(0).Value
-            过虑选中网站标识 = 修改标识
-            读取过虑数据(过虑选中网站标识)
-            读取包含数据(过虑选中网站标识)
+            选中网站标识 = 修改标识
+            读取过虑数据(选中网站标识)
+            读取包含数据(选中网站标识)
             过虑标识 = 0
-            选中网站标识 = 0
+            包含标识 = 0
         Catch ex As Exception
         End Try
     End Sub
@@ -214,13 +214,13 @@ Public Class 添加网站
             TB网站名称.Text = DGV现在网站.CurrentRow.Cells(0).Value
             Me.Button1.Text = "修改"
             选中网站名称 = DGV现在网站.CurrentRow.Cells(0).Value
-            过虑选中网站标识 = 修改标识
-            读取过虑数据(过虑选中网站标识)
-            读取包含数据(过虑选中网站标识)
+            选中网站标识 = 修改标识
+            读取过虑数据(选中网站标识)
+            读取包含数据(选中网站标识)
             TB过虑名称.Text = ""
             TB包含.Text = ""
             过虑标识 = 0
-            选中网站标识 = 0
+            包含标识 = 0
         Catch ex As Exception
         End Try
     End Sub
@@ -235,7 +235,7 @@ Public Class 添加网站
                 ' Duplicates are checked per website (cid), so the same keyword can exist under
                 ' different websites. Saving an edit without changing the name hits this check
                 ' too.
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 过虑选中网站标识)
+                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
                 If check_error.Rows.Count > 0 Then
                     MsgBox("已经有同样的过虑名称", MsgBoxStyle.OkOnly)
                     Exit Sub
@@ -244,7 +244,7 @@ Public Class 添加网站
                 '修改
                 If dbhelper.执行数据库("update webwy_srl set name='" & TB过虑名称.Text.Replace("'", "''") & "' where id=" & 过虑标识) = True Then
                     Threading.Thread.Sleep(1000)
-                    读取过虑数据(过虑选中网站标识)
+                    读取过虑数据(选中网站标识)
                 End If
                 ' The box is cleared and the form returns to add mode even when the update fails.
                 TB过虑名称.Text = ""
@@ -254,17 +254,17 @@ Public Class 添加网站
             End If
         Else
             '检查数据
-            If TB过虑名称.Text <> "" And 过虑选中网站标识 > 0 Then
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 过虑选中网站标识)
+            If TB过虑名称.Text <> "" And 选中网站标识 > 0 Then
+                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
                 If check_error.Rows.Count > 0 Then
                     MsgBox("已经有同样的过虑名称", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
 
                 ' wname stores the website name as it was at insert time.
-                If dbhelper.执行数据库("insert into webwy_srl(name,wname,cid) values('" & TB过虑名称.Text.Replace("'", "''") & "','" & 选中网站名称.Replace("'", "''") & "'," & 过虑选中网站标识 & ")") = True Then
+                If dbhelper.执行数据库("insert into webwy_srl(name,wname,cid) values('" & TB过虑名称.Text.Replace("'", "''") & "','" & 选中网站名称.Replace("'", "''") & "'," & 选中网站标识 & ")") = True Then
                     Threading.Thread.Sleep(1000)
-                    读取过虑数据(过虑选中网站标识)
+                    读取过虑数据(选中网站标识)
                 End If
             Else
                 MsgBox("请先选择要添加过虑的网站", MsgBoxStyle.OkOnly)
@@ -286,7 +286,7 @@ Public Class 添加网站
             If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
                 If dbhelper.执行数据库("delete from webwy_srl where id=" & DataGridView1过虑.CurrentRow.Cells(3).Value) = True Then
                     Threading.Thread.Sleep(1000)
-                    读取过虑数据(过虑选中网站标识)
+                    读取过虑数据(选中网站标识)
                 End If
             End If
         Catch ex As Exception
@@ -302,39 +302,38 @@ Public Class 添加网站
 
     Private Sub BT包含_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT包含.Click
         '修改标识大于0则设置为修改，否则为增加
-        If 选中网站标识 > 0 Then
+        If 包含标识 > 0 Then
             '检查数据
             If TB包含.Text <> "" Then
-                ' The cid comes from 过虑选中网站标识, while the update below uses the row id in 选中网站标识.
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 过虑选中网站标识)
+                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
                 If check_error.Rows.Count > 0 Then
                     MsgBox("已经有同样的包含名称", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
 
                 '修改
-                If dbhelper.执行数据库("update webwy_srlcon set name='" & TB包含.Text.Replace("'", "''") & "' where id=" & 选中网站标识) = True Then
+                If dbhelper.执行数据库("update webwy_srlcon set name='" & TB包含.Text.Replace("'", "''") & "' where id=" & 包含标识) = True Then
                     Threading.Thread.Sleep(1000)
-                    读取包含数据(过虑选中网站标识)
+                    读取包含数据(选中网站标识)
                 End If
                 ' Add mode is restored whether or not the update succeeded.
                 TB包含.Text = ""
-                选中网站标识 = 0
+                包含标识 = 0
             Else
                 MsgBox("请输入包含名称：", MsgBoxStyle.OkOnly)
             End If
         Else
             '检查数据
-            If TB包含.Text <> "" And 过虑选中网站标识 > 0 Then
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 过虑选中网站标识)
+            If TB包含.Text <> "" And 选中网站标识 > 0 Then
+                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
                 If check_error.Rows.Count > 0 Then
                     MsgBox("已经有同样的包含名称", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
 
-                If dbhelper.执行数据库("insert into webwy_srlcon(name,wname,cid) values('" & TB包含.Text.Replace("'", "''") & "','" & 选中网站名称.Replace("'", "''") & "'," & 过虑选中网站标识 & ")") = True Then
+                If dbhelper.执行数据库("insert into webwy_srlcon(name,wname,cid) values('" & TB包含.Text.Replace("'", "''") & "','" & 选中网站名称.Replace("'", "''") & "'," & 选中网站标识 & ")") = True Then
                     Threading.Thread.Sleep(1000)
-                    读取包含数据(过虑选中网站标识)
+                    读取包含数据(选中网站标识)
                 End If
             Else
                 MsgBox("请先选择要添加包含的网站", MsgBoxStyle.OkOnly)
@@ -350,7 +349,7 @@ Public Class 添加网站
 
     Private Sub 修改ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         Try
-            选中网站标识 = DataGridView1包含.CurrentRow.Cells(3).Value
+            包含标识 = DataGridView1包含.CurrentRow.Cells(3).Value
             TB包含.Text = DataGridView1包含.CurrentRow.Cells(0).Value
             BT包含.Text = "修改"
         Catch ex As Exception
@@ -362,7 +361,7 @@ Public Class 添加网站
             If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
                 If dbhelper.执行数据库("delete from webwy_srlcon where id=" & DataGridView1包含.CurrentRow.Cells(3).Value) = True Then
                     Threading.Thread.Sleep(1000)
-                    读取包含数据(过虑选中网站标识)
+                    读取包含数据(选中网站标识)
                 End If
             End If
         Catch ex As Exception
