@@ -35,32 +35,32 @@ Public Class 添加网站
         TB网站地址.Text = "http://"
         Me.Button1.Text = "添加"
         修改标识 = 0
-        Dim get_error As DataTable = dbhelper.读取数据库("select * from webwy_web")
+        Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_web")
         网站名称.DataPropertyName = "name"
         网站地址.DataPropertyName = "url"
         id.DataPropertyName = "id"
-        DGV现在网站.DataSource = get_error
+        DGV现在网站.DataSource = dt
     End Sub
 
     Public Sub 读取过虑数据(ByVal cid As Integer)
         ' cid is an Integer, so it is concatenated without quotes.
-        Dim get_error As DataTable = dbhelper.读取数据库("select * from webwy_srl where cid=" & cid)
+        Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_srl where cid=" & cid)
         dgv过虑名称.DataPropertyName = "name"
         dgv过虑所属网站.DataPropertyName = "wname"
         dgv过虑id.DataPropertyName = "id"
         dgv过虑cid.DataPropertyName = "cid"
         ' In both keyword grids, Cells(0) is the name and the hidden Cells(3) is the id that edit
         ' and delete use.
-        Me.DataGridView1过虑.DataSource = get_error
+        Me.DataGridView1过虑.DataSource = dt
     End Sub
 
     Public Sub 读取包含数据(ByVal cid As Integer)
-        Dim get_error As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where cid=" & cid)
+        Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where cid=" & cid)
         dgv包含名称.DataPropertyName = "name"
         dgv包含所属网站.DataPropertyName = "wname"
         dgv包含id.DataPropertyName = "id"
         dgv包含cid.DataPropertyName = "cid"
-        Me.DataGridView1包含.DataSource = get_error
+        Me.DataGridView1包含.DataSource = dt
     End Sub
 
 #End Region
@@ -80,12 +80,11 @@ Public Class 添加网站
         End If
         ' This counts as a duplicate only when both url and name match. Doubling single quotes
         ' keeps a typed ' inside the SQL string literal.
-        Dim get_error As DataTable = dbhelper.读取数据库("select * from webwy_web where url='" & TB网站地址.Text.Replace("'", "''") & "' and name='" & TB网站名称.Text.Replace("'", "''") & "'")
-        If get_error.Rows.Count > 0 Then
+        Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_web where url='" & TB网站地址.Text.Replace("'", "''") & "' and name='" & TB网站名称.Text.Replace("'", "''") & "'")
+        If dt.Rows.Count > 0 Then
             MsgBox("已经有相同的网站添加过", MsgBoxStyle.OkOnly)
         Else
-            Dim get_add_web As Boolean = dbhelper.执行数据库("insert into webwy_web(name,url) values('" & TB网站名称.Text.Replace("'", "''") & "','" & TB网站地址.Text.Replace("'", "''") & "')")
-            If get_add_web = True Then
+            If dbhelper.执行数据库("insert into webwy_web(name,url) values('" & TB网站名称.Text.Replace("'", "''") & "','" & TB网站地址.Text.Replace("'", "''") & "')") = True Then
                 TB网站名称.Text = ""
                 TB网站地址.Text = "http://"
                 ' This blocks the UI thread for one second before reloading.
@@ -118,8 +117,7 @@ Public Class 添加网站
 
         ' Only the webwy_web row changes. wname in existing keyword rows keeps the old website
         ' name.
-        Dim get_set_web As Boolean = dbhelper.执行数据库("update webwy_web set name='" & TB网站名称.Text.Replace("'", "''") & "',url='" & TB网站地址.Text.Replace("'", "''") & "' where id=" & 修改标识)
-        If get_set_web = True Then
+        If dbhelper.执行数据库("update webwy_web set name='" & TB网站名称.Text.Replace("'", "''") & "',url='" & TB网站地址.Text.Replace("'", "''") & "' where id=" & 修改标识) = True Then
             TB网站名称.Text = ""
             TB网站地址.Text = "http://"
             Me.Button1.Text = "添加"
@@ -235,8 +233,8 @@ Public Class 添加网站
                 ' Duplicates are checked per website (cid), so the same keyword can exist under
                 ' different websites. Saving an edit without changing the name hits this check
                 ' too.
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
-                If check_error.Rows.Count > 0 Then
+                Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
+                If dt.Rows.Count > 0 Then
                     MsgBox("已经有同样的过虑名称", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
@@ -255,8 +253,8 @@ Public Class 添加网站
         Else
             '检查数据
             If TB过虑名称.Text <> "" And 选中网站标识 > 0 Then
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
-                If check_error.Rows.Count > 0 Then
+                Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_srl where name='" & TB过虑名称.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
+                If dt.Rows.Count > 0 Then
                     MsgBox("已经有同样的过虑名称", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
@@ -305,8 +303,8 @@ Public Class 添加网站
         If 包含标识 > 0 Then
             '检查数据
             If TB包含.Text <> "" Then
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
-                If check_error.Rows.Count > 0 Then
+                Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
+                If dt.Rows.Count > 0 Then
                     MsgBox("已经有同样的包含名称", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
@@ -325,8 +323,8 @@ Public Class 添加网站
         Else
             '检查数据
             If TB包含.Text <> "" And 选中网站标识 > 0 Then
-                Dim check_error As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
-                If check_error.Rows.Count > 0 Then
+                Dim dt As DataTable = dbhelper.读取数据库("select * from webwy_srlcon where name='" & TB包含.Text.Replace("'", "''") & "' and cid=" & 选中网站标识)
+                If dt.Rows.Count > 0 Then
                     MsgBox("已经有同样的包含名称", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
