@@ -49,8 +49,6 @@ Public Class 添加网站
         dgv过虑所属网站.DataPropertyName = "wname"
         dgv过虑id.DataPropertyName = "id"
         dgv过虑cid.DataPropertyName = "cid"
-        ' In both keyword grids, Cells(0) is the name and the hidden Cells(3) is the id that edit
-        ' and delete use.
         Me.DataGridView1过虑.DataSource = dt
     End Sub
 
@@ -175,7 +173,7 @@ Public Class 添加网站
             If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
                 ' Only the webwy_web row is deleted here. Any exception, such as having no current
                 ' row, is swallowed silently.
-                If dbhelper.执行数据库("delete from webwy_web where id=" & DGV现在网站.CurrentRow.Cells(2).Value.ToString) = True Then
+                If dbhelper.执行数据库("delete from webwy_web where id=" & DGV现在网站.CurrentRow.Cells(id.Name).Value.ToString) = True Then
                     读取数据()
                 End If
             End If
@@ -188,11 +186,11 @@ Public Class 添加网站
     '网站数据选择修改
     Private Sub 修改ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 修改ToolStripMenuItem.Click
         Try
-            修改标识 = DGV现在网站.CurrentRow.Cells(2).Value
-            TB网站地址.Text = DGV现在网站.CurrentRow.Cells(1).Value
-            TB网站名称.Text = DGV现在网站.CurrentRow.Cells(0).Value
+            修改标识 = DGV现在网站.CurrentRow.Cells(id.Name).Value
+            TB网站地址.Text = DGV现在网站.CurrentRow.Cells(网站地址.Name).Value
+            TB网站名称.Text = DGV现在网站.CurrentRow.Cells(网站名称.Name).Value
             Me.Button1.Text = "修改"
-            选中网站名称 = DGV现在网站.CurrentRow.Cells(0).Value
+            选中网站名称 = DGV现在网站.CurrentRow.Cells(网站名称.Name).Value
             选中网站标识 = 修改标识
             读取过虑数据(选中网站标识)
             读取包含数据(选中网站标识)
@@ -207,11 +205,11 @@ Public Class 添加网站
     ''' </summary>
     Private Sub DGV现在网站_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV现在网站.CellClick
         Try
-            修改标识 = DGV现在网站.CurrentRow.Cells(2).Value
-            TB网站地址.Text = DGV现在网站.CurrentRow.Cells(1).Value
-            TB网站名称.Text = DGV现在网站.CurrentRow.Cells(0).Value
+            修改标识 = DGV现在网站.CurrentRow.Cells(id.Name).Value
+            TB网站地址.Text = DGV现在网站.CurrentRow.Cells(网站地址.Name).Value
+            TB网站名称.Text = DGV现在网站.CurrentRow.Cells(网站名称.Name).Value
             Me.Button1.Text = "修改"
-            选中网站名称 = DGV现在网站.CurrentRow.Cells(0).Value
+            选中网站名称 = DGV现在网站.CurrentRow.Cells(网站名称.Name).Value
             选中网站标识 = 修改标识
             读取过虑数据(选中网站标识)
             读取包含数据(选中网站标识)
@@ -272,8 +270,8 @@ Public Class 添加网站
 
     Private Sub 修改ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Try
-            过虑标识 = DataGridView1过虑.CurrentRow.Cells(3).Value
-            TB过虑名称.Text = DataGridView1过虑.CurrentRow.Cells(0).Value
+            过虑标识 = DataGridView1过虑.CurrentRow.Cells(dgv过虑id.Name).Value
+            TB过虑名称.Text = DataGridView1过虑.CurrentRow.Cells(dgv过虑名称.Name).Value
             BT过虑确定.Text = "修改"
         Catch ex As Exception
         End Try
@@ -282,7 +280,7 @@ Public Class 添加网站
     Private Sub 删除ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Try
             If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
-                If dbhelper.执行数据库("delete from webwy_srl where id=" & DataGridView1过虑.CurrentRow.Cells(3).Value) = True Then
+                If dbhelper.执行数据库("delete from webwy_srl where id=" & DataGridView1过虑.CurrentRow.Cells(dgv过虑id.Name).Value) = True Then
                     Threading.Thread.Sleep(1000)
                     读取过虑数据(选中网站标识)
                 End If
@@ -347,8 +345,8 @@ Public Class 添加网站
 
     Private Sub 修改ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         Try
-            包含标识 = DataGridView1包含.CurrentRow.Cells(3).Value
-            TB包含.Text = DataGridView1包含.CurrentRow.Cells(0).Value
+            包含标识 = DataGridView1包含.CurrentRow.Cells(dgv包含id.Name).Value
+            TB包含.Text = DataGridView1包含.CurrentRow.Cells(dgv包含名称.Name).Value
             BT包含.Text = "修改"
         Catch ex As Exception
         End Try
@@ -357,7 +355,7 @@ Public Class 添加网站
     Private Sub 删除ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         Try
             If MsgBox("是否真的要删除此记录？", MsgBoxStyle.YesNo, "问题") = MsgBoxResult.Yes Then
-                If dbhelper.执行数据库("delete from webwy_srlcon where id=" & DataGridView1包含.CurrentRow.Cells(3).Value) = True Then
+                If dbhelper.执行数据库("delete from webwy_srlcon where id=" & DataGridView1包含.CurrentRow.Cells(dgv包含id.Name).Value) = True Then
                     Threading.Thread.Sleep(1000)
                     读取包含数据(选中网站标识)
                 End If
